@@ -116,7 +116,7 @@ Public Class frmTicTacToe
         ' The computer first completes any line where it already has two, then blocks any line
         ' where X has two. The turn flips to X after its move, so the IsComputersTurn check makes
         ' every later set do nothing.
-        objLstWinningSets.ForEach(Function(a) ComputerMove(a, "y"))
+        objLstWinningSets.ForEach(Function(a) ComputerMove(a, sComputerLetter))
         objLstWinningSets.ForEach(Function(a) ComputerMove(a, "x"))
         If IsComputersTurn() Then
             ' Center first, then corners, in the order given in SetupLists. Any empty cell is used
