@@ -172,10 +172,7 @@ Public Class frmTicTacToe
     End Function
 
     Private Function GetCountForLetter(ListObj As List(Of Button), Letter As String) As Integer
-        Dim nCount As Integer = 0
-
-        nCount = ListObj.Where(Function(a) a.Text.ToLower = Letter.ToLower).Count()
-        Return nCount
+        Return ListObj.Where(Function(a) a.Text.ToLower = Letter.ToLower).Count()
     End Function
 #End Region
 
